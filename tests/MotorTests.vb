@@ -1,0 +1,92 @@
+Public Class MotorTests
+    Inherits WizardTest
+
+    ''' <summary>Types the data of the README's motor example on DadosMotor.</summary>
+    Private Shared Sub TypeExampleData()
+        With Screens.DadosMotor
+            .TbTensaoMotor.Text = "400"
+            .TbCorrenteMotor.Text = "100"
+            .TbPotenciaMotor.Text = "55"
+            .TbCosMotor.Text = "0,85"
+            .TbZMotor.Text = "2,5"
+            .TbPriTI.Text = "200"
+            .TbSecTI.Text = "5"
+            .TbIRele.Text = "1"
+            .TbfIs.Text = "6"
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub TheMotorExampleGivesItsSettings()
+        Answer = Sub(dialog) Reply(dialog, "0,5")
+        Choose(Function(geral) geral.RbMotor)
+        TypeExampleData()
+        Screens.DadosMotor.DadosMotorSeguinte.PerformClick()
+        With Screens.ProtecMotor
+            .CbSC.Checked = True
+            .CbSCth.Checked = True
+            .CbCC3.Checked = True
+            .CbCC2.Checked = True
+            .CbCC1.Checked = True
+            .ProtecMotorSeguinte.PerformClick()
+        End With
+        Assert.Single(Dialogs)
+        With Screens.CalculosMotor
+            Assert.True(.Visible)
+            Assert.Equal({"300", "2,5", "92,38", "80", "76,98"}, {.SCV.Text, .SCthV.Text, .CC3V.Text, .CC2V.Text, .CC1V.Text})
+            Assert.False(.CC0.Enabled)
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyBoxIsRefusedAndTheScreenStays()
+        Choose(Function(geral) geral.RbMotor)
+        TypeExampleData()
+        Screens.DadosMotor.TbZMotor.Text = ""
+        Screens.DadosMotor.DadosMotorSeguinte.PerformClick()
+        Assert.Single(Dialogs)
+        Assert.True(Screens.DadosMotor.Visible)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(screen) TypeOf screen Is ProtecMotor)
+    End Sub
+
+    <Fact>
+    Public Sub ATypedDotBecomesACommaInEveryBoxAndOtherKeysStay()
+        Choose(Function(geral) geral.RbMotor)
+        Dim boxes = Screens.DadosMotor.Controls.OfType(Of TextBox)().ToList()
+        Assert.Equal(9, boxes.Count)
+        Assert.All(boxes, Sub(box)
+                              Assert.Equal(","c, Press(box, "."c))
+                              Assert.Equal("5"c, Press(box, "5"c))
+                          End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CC0AsksForZ0AndUsesIt()
+        Answer = Sub(dialog) Reply(dialog, "1,5")
+        Choose(Function(geral) geral.RbMotor)
+        TypeExampleData()
+        Screens.DadosMotor.DadosMotorSeguinte.PerformClick()
+        Screens.ProtecMotor.CbCC0.Checked = True
+        Screens.ProtecMotor.ProtecMotorSeguinte.PerformClick()
+        Assert.Single(Dialogs)
+        Assert.Equal("57,74", Screens.CalculosMotor.CC0V.Text)
+        Assert.False(Screens.CalculosMotor.CC1.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub AnteriorGoesBackOneStepKeepingWhatWasTyped()
+        Choose(Function(geral) geral.RbMotor)
+        TypeExampleData()
+        Screens.DadosMotor.DadosMotorSeguinte.PerformClick()
+        Screens.ProtecMotor.CbSC.Checked = True
+        Screens.ProtecMotor.ProtecMotorSeguinte.PerformClick()
+        Screens.CalculosMotor.CalculosMotorAnterior.PerformClick()
+        Assert.True(Screens.ProtecMotor.Visible And Screens.ProtecMotor.CbSC.Checked)
+        Screens.ProtecMotor.ProtecMotorAnterior.PerformClick()
+        Assert.True(Screens.DadosMotor.Visible)
+        Assert.Equal("0,85", Screens.DadosMotor.TbCosMotor.Text)
+        Screens.DadosMotor.DadosMotorAnterior.PerformClick()
+        Assert.True(Screens.Geral.Visible And Screens.Geral.RbMotor.Checked)
+    End Sub
+
+End Class
