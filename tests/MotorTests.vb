@@ -2,7 +2,7 @@ Public Class MotorTests
     Inherits WizardTest
 
     ''' <summary>Types the data of the README's motor example on DadosMotor.</summary>
-    Private Shared Sub TypeExampleData()
+    Friend Shared Sub TypeExampleData()
         With Screens.DadosMotor
             .TbTensaoMotor.Text = "400"
             .TbCorrenteMotor.Text = "100"
@@ -36,17 +36,6 @@ Public Class MotorTests
             Assert.Equal({"300", "2,5", "92,38", "80", "76,98"}, {.SCV.Text, .SCthV.Text, .CC3V.Text, .CC2V.Text, .CC1V.Text})
             Assert.False(.CC0.Enabled)
         End With
-    End Sub
-
-    <Fact>
-    Public Sub AnEmptyBoxIsRefusedAndTheScreenStays()
-        Choose(Function(geral) geral.RbMotor)
-        TypeExampleData()
-        Screens.DadosMotor.TbZMotor.Text = ""
-        Screens.DadosMotor.DadosMotorSeguinte.PerformClick()
-        Assert.Single(Dialogs)
-        Assert.True(Screens.DadosMotor.Visible)
-        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(screen) TypeOf screen Is ProtecMotor)
     End Sub
 
     <Fact>

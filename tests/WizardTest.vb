@@ -46,6 +46,39 @@ Public MustInherit Class WizardTest
         Return e.KeyChar
     End Function
 
+    ''' <summary>
+    ''' Goes on from a Protec screen twice, first with every other protection ticked, then, back
+    ''' from the results with their Anterior, with each tick turned over. Each time the results
+    ''' are shown with no dialog on the way, and each protection X of a tick CbX is enabled with
+    ''' "0000" in XV when ticked, X and XV disabled when not.
+    ''' </summary>
+    Protected Sub AssertEachTickReachesTheResults(protec As Form, results As Func(Of Form), count As Integer)
+        Dim ticks = protec.Controls.OfType(Of CheckBox)().ToList()
+        Assert.Equal(count, ticks.Count)
+        For pass = 0 To 1
+            For i = 0 To ticks.Count - 1
+                ticks(i).Checked = (i + pass) Mod 2 = 0
+            Next
+            Click(protec, "Seguinte")
+            Dim shown = results()
+            Assert.Empty(Dialogs)
+            Assert.True(shown.Visible)
+            Assert.All(ticks, Sub(tick)
+                                  Dim name = tick.Name.Substring(2)
+                                  Assert.Equal(tick.Checked, shown.Controls(name).Enabled)
+                                  Assert.Equal(tick.Checked, shown.Controls(name & "V").Enabled)
+                                  Assert.Equal(If(tick.Checked, "0000", ""), shown.Controls(name & "V").Text)
+                              End Sub)
+            Click(shown, "Anterior")
+            Assert.True(protec.Visible)
+        Next
+    End Sub
+
+    ''' <summary>Presses the button that a screen names after itself, as ProtecGeradorSeguinte.</summary>
+    Private Shared Sub Click(screen As Form, button As String)
+        CType(screen.Controls(screen.Name & button), Button).PerformClick()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         answerer.Dispose()
         For Each screen In Application.OpenForms.Cast(Of Form)().ToList()
