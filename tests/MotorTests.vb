@@ -16,12 +16,17 @@ Public Class MotorTests
         End With
     End Sub
 
-    <Fact>
-    Public Sub TheMotorExampleGivesItsSettings()
-        Answer = Sub(dialog) Reply(dialog, "0,5")
+    ''' <summary>Goes from Geral through DadosMotor, filled with the example's data, to ProtecMotor.</summary>
+    Private Shared Sub ReachProtecMotor()
         Choose(Function(geral) geral.RbMotor)
         TypeExampleData()
         Screens.DadosMotor.DadosMotorSeguinte.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub TheMotorExampleGivesItsSettings()
+        Answer = Sub(dialog) Reply(dialog, "0,5")
+        ReachProtecMotor()
         With Screens.ProtecMotor
             .CbSC.Checked = True
             .CbSCth.Checked = True
@@ -52,9 +57,7 @@ Public Class MotorTests
     <Fact>
     Public Sub CC0AsksForZ0AndUsesIt()
         Answer = Sub(dialog) Reply(dialog, "1,5")
-        Choose(Function(geral) geral.RbMotor)
-        TypeExampleData()
-        Screens.DadosMotor.DadosMotorSeguinte.PerformClick()
+        ReachProtecMotor()
         Screens.ProtecMotor.CbCC0.Checked = True
         Screens.ProtecMotor.ProtecMotorSeguinte.PerformClick()
         Assert.Single(Dialogs)
@@ -64,9 +67,7 @@ Public Class MotorTests
 
     <Fact>
     Public Sub AnteriorGoesBackOneStepKeepingWhatWasTyped()
-        Choose(Function(geral) geral.RbMotor)
-        TypeExampleData()
-        Screens.DadosMotor.DadosMotorSeguinte.PerformClick()
+        ReachProtecMotor()
         Screens.ProtecMotor.CbSC.Checked = True
         Screens.ProtecMotor.ProtecMotorSeguinte.PerformClick()
         Screens.CalculosMotor.CalculosMotorAnterior.PerformClick()
