@@ -13,8 +13,8 @@ Public Class Geral
         If RbChegada.Checked = True Then
             DadosChegada.Show()
         End If
-        ' Hide keeps this form and its choice for a later Show.
-        Me.Hide()
+        ' Hide keeps this form and its choice for a later Show; with no choice made it stays shown.
+        If RbMotor.Checked Or RbGerador.Checked Or RbChegada.Checked Then Me.Hide()
     End Sub
 
     Private Sub GeralSeguinte_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles GeralSeguinte.MouseHover

@@ -32,7 +32,7 @@ Public Class ProtecGerador
 #Region "Marcar e Desmarcar: Depedendo das protecções seleccionadas elas serão calculadas no proximo painel"
     ''' <summary>
     ''' Each CheckBox maps by name to a control X and a value box XV on CalculosGerador. A ticked
-    ''' box enables X and sets XV to "0000", so every press resets that value, even after a return
+    ''' box enables X and XV and sets XV to "0000", so every press resets that value, even after a return
     ''' from the next screen. An unticked box disables both X and XV. The pairs are independent, so
     ''' their order does not matter. Going through My.Forms creates CalculosGerador's default
     ''' instance if it does not exist yet.
@@ -40,6 +40,7 @@ Public Class ProtecGerador
     Private Sub ProtecGeradorSeguinte_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProtecGeradorSeguinte.Click
         If CbSC.Checked = True Then
             My.Forms.CalculosGerador.SC.Enabled = True
+            My.Forms.CalculosGerador.SCV.Enabled = True
             My.Forms.CalculosGerador.SCV.Text = "0000"
         Else
             My.Forms.CalculosGerador.SC.Enabled = False
@@ -47,6 +48,7 @@ Public Class ProtecGerador
         End If
         If CbCC.Checked = True Then
             My.Forms.CalculosGerador.CC.Enabled = True
+            My.Forms.CalculosGerador.CCV.Enabled = True
             My.Forms.CalculosGerador.CCV.Text = "0000"
         Else
             My.Forms.CalculosGerador.CC.Enabled = False
@@ -54,6 +56,7 @@ Public Class ProtecGerador
         End If
         If CbSCth.Checked = True Then
             My.Forms.CalculosGerador.SCth.Enabled = True
+            My.Forms.CalculosGerador.SCthV.Enabled = True
             My.Forms.CalculosGerador.SCthV.Text = "0000"
         Else
             My.Forms.CalculosGerador.SCth.Enabled = False
@@ -61,6 +64,7 @@ Public Class ProtecGerador
         End If
         If CbDF.Checked = True Then
             My.Forms.CalculosGerador.DF.Enabled = True
+            My.Forms.CalculosGerador.DFV.Enabled = True
             My.Forms.CalculosGerador.DFV.Text = "0000"
         Else
             My.Forms.CalculosGerador.DF.Enabled = False
@@ -68,6 +72,7 @@ Public Class ProtecGerador
         End If
         If CbFTb.Checked = True Then
             My.Forms.CalculosGerador.FTb.Enabled = True
+            My.Forms.CalculosGerador.FTbV.Enabled = True
             My.Forms.CalculosGerador.FTbV.Text = "0000"
         Else
             My.Forms.CalculosGerador.FTb.Enabled = False
@@ -75,6 +80,7 @@ Public Class ProtecGerador
         End If
         If CbFTa.Checked = True Then
             My.Forms.CalculosGerador.FTa.Enabled = True
+            My.Forms.CalculosGerador.FTaV.Enabled = True
             My.Forms.CalculosGerador.FTaV.Text = "0000"
         Else
             My.Forms.CalculosGerador.FTa.Enabled = False
@@ -82,6 +88,7 @@ Public Class ProtecGerador
         End If
         If CbDsf.Checked = True Then
             My.Forms.CalculosGerador.Dsf.Enabled = True
+            My.Forms.CalculosGerador.DsfV.Enabled = True
             My.Forms.CalculosGerador.DsfV.Text = "0000"
         Else
             My.Forms.CalculosGerador.Dsf.Enabled = False
@@ -90,6 +97,7 @@ Public Class ProtecGerador
 
         If CbFD.Checked = True Then
             My.Forms.CalculosGerador.FD.Enabled = True
+            My.Forms.CalculosGerador.FDV.Enabled = True
             My.Forms.CalculosGerador.FDV.Text = "0000"
         Else
             My.Forms.CalculosGerador.FD.Enabled = False
@@ -98,6 +106,7 @@ Public Class ProtecGerador
 
         If CbSFI.Checked = True Then
             My.Forms.CalculosGerador.SFI.Enabled = True
+            My.Forms.CalculosGerador.SFIV.Enabled = True
             My.Forms.CalculosGerador.SFIV.Text = "0000"
         Else
             My.Forms.CalculosGerador.SFI.Enabled = False
@@ -106,6 +115,7 @@ Public Class ProtecGerador
 
         If CbSubT.Checked = True Then
             My.Forms.CalculosGerador.SubT.Enabled = True
+            My.Forms.CalculosGerador.SubTV.Enabled = True
             My.Forms.CalculosGerador.SubTV.Text = "0000"
         Else
             My.Forms.CalculosGerador.SubT.Enabled = False
@@ -114,6 +124,7 @@ Public Class ProtecGerador
 
         If CbSobT.Checked = True Then
             My.Forms.CalculosGerador.SobT.Enabled = True
+            My.Forms.CalculosGerador.SobTV.Enabled = True
             My.Forms.CalculosGerador.SobTV.Text = "0000"
         Else
             My.Forms.CalculosGerador.SobT.Enabled = False
@@ -121,6 +132,7 @@ Public Class ProtecGerador
         End If
         If CbRB.Checked = True Then
             My.Forms.CalculosGerador.RB.Enabled = True
+            My.Forms.CalculosGerador.RBV.Enabled = True
             My.Forms.CalculosGerador.RBV.Text = "0000"
         Else
             My.Forms.CalculosGerador.RB.Enabled = False
@@ -128,6 +140,7 @@ Public Class ProtecGerador
         End If
         If CbAL.Checked = True Then
             My.Forms.CalculosGerador.AL.Enabled = True
+            My.Forms.CalculosGerador.ALV.Enabled = True
             My.Forms.CalculosGerador.ALV.Text = "0000"
         Else
             My.Forms.CalculosGerador.AL.Enabled = False
@@ -135,6 +148,7 @@ Public Class ProtecGerador
         End If
         If CbNA.Checked = True Then
             My.Forms.CalculosGerador.NA.Enabled = True
+            My.Forms.CalculosGerador.NAV.Enabled = True
             My.Forms.CalculosGerador.NAV.Text = "0000"
         Else
             My.Forms.CalculosGerador.NA.Enabled = False
@@ -142,6 +156,7 @@ Public Class ProtecGerador
         End If
         If CbSobP.Checked = True Then
             My.Forms.CalculosGerador.SobP.Enabled = True
+            My.Forms.CalculosGerador.SobPV.Enabled = True
             My.Forms.CalculosGerador.SobPV.Text = "0000"
         Else
             My.Forms.CalculosGerador.SobP.Enabled = False
@@ -150,6 +165,7 @@ Public Class ProtecGerador
 
         If CbMinF.Checked = True Then
             My.Forms.CalculosGerador.MinF.Enabled = True
+            My.Forms.CalculosGerador.MinFV.Enabled = True
             My.Forms.CalculosGerador.MinFV.Text = "0000"
         Else
             My.Forms.CalculosGerador.MinF.Enabled = False
@@ -157,6 +173,7 @@ Public Class ProtecGerador
         End If
         If CbMaxF.Checked = True Then
             My.Forms.CalculosGerador.MaxF.Enabled = True
+            My.Forms.CalculosGerador.MaxFV.Enabled = True
             My.Forms.CalculosGerador.MaxFV.Text = "0000"
         Else
             My.Forms.CalculosGerador.MaxF.Enabled = False

@@ -36,10 +36,11 @@ Public Class ProtecMotor
     Private Sub ProtecMotorSeguinte_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProtecMotorSeguinte.Click
         If CbSC.Checked Then
             CalculosMotor.SC.Enabled = True
+            CalculosMotor.SCV.Enabled = True
             ' Istart is half the start current Inm×fIs, expressed at the CT secondary in multiples
             ' of IRele. With Inm=100, fIs=6, CT 200/5 and IRele=1 this gives 100×6×5/200/2 = 7.5.
             Istart = Inm * fIs * (CT2 / (CT1 * IRele)) / 2
-            Math.Round(Istart, 2)
+            Istart = Math.Round(Istart, 2)
             ' This converts back to primary amps: 7.5×1×200/5 = 300 A, which is half of 600 A.
             CalculosMotor.SCV.Text = Istart * IRele * (CT1 / CT2)
         Else
@@ -49,6 +50,7 @@ Public Class ProtecMotor
 
         If Me.CbSCth.Checked Then
             CalculosMotor.SCth.Enabled = True
+            CalculosMotor.SCthV.Enabled = True
             CalculosMotor.SCthV.Text = Math.Round(Inm * (CT2 / (CT1 * IRele)), 2)
         Else
             CalculosMotor.SCth.Enabled = False
@@ -57,6 +59,7 @@ Public Class ProtecMotor
 
         If Me.CbCC3.Checked Then
             CalculosMotor.CC3.Enabled = True
+            CalculosMotor.CC3V.Enabled = True
             ' This is phase voltage over Zcc, so 400 V and Zcc=2 give 115.47. A Zcc of zero gives
             ' infinity, not an exception.
             Icc3 = (Vnm / Math.Sqrt(3)) / Zcc
@@ -68,6 +71,7 @@ Public Class ProtecMotor
 
         If Me.CbCC2.Checked Then
             CalculosMotor.CC2.Enabled = True
+            CalculosMotor.CC2V.Enabled = True
             ' The same inputs give 100, which is √3/2 of Icc3.
             Icc2 = Vnm / (2 * Zcc)
             CalculosMotor.CC2V.Text = Math.Round(Icc2, 2)
@@ -78,8 +82,14 @@ Public Class ProtecMotor
 
         If Me.CbCC1.Checked Then
             CalculosMotor.CC1.Enabled = True
-            ' Cancel returns an empty string, which fails the conversion to Double.
-            Zln = InputBox("Por favor introduza o valor da impedância de linha (Zln)")
+            CalculosMotor.CC1V.Enabled = True
+            ' Cancel returns an empty string; that or any non-numeric answer keeps this screen open.
+            Dim ZlnTexto As String = InputBox("Por favor introduza o valor da impedância de linha (Zln)")
+            If IsNumeric(ZlnTexto) = False Then
+                MsgBox("Valores inválidos." & vbNewLine & "Verifique valores introduzidos.", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+            Zln = ZlnTexto
             Icc1 = (Vnm / Math.Sqrt(3)) / (Zcc + Zln)
             CalculosMotor.CC1V.Text = Math.Round(Icc1, 2)
         Else
@@ -89,7 +99,13 @@ Public Class ProtecMotor
 
         If Me.CbCC0.Checked Then
             CalculosMotor.CC0.Enabled = True
-            Z0 = InputBox("Por favor introduza o valor da impedância homopolar (Z0)")
+            CalculosMotor.CC0V.Enabled = True
+            Dim Z0Texto As String = InputBox("Por favor introduza o valor da impedância homopolar (Z0)")
+            If IsNumeric(Z0Texto) = False Then
+                MsgBox("Valores inválidos." & vbNewLine & "Verifique valores introduzidos.", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+            Z0 = Z0Texto
             Icc0 = (Vnm / Math.Sqrt(3)) / (Zcc + Z0)
             CalculosMotor.CC0V.Text = Math.Round(Icc0, 2)
         Else

@@ -23,7 +23,7 @@ Public Class ProtecChegada
     End Sub
 
     ''' <summary>
-    ''' Each ticked function enables its field on CalculosChegada and resets its value to "0000",
+    ''' Each ticked function enables its field and value on CalculosChegada and resets the value to "0000",
     ''' overwriting anything typed earlier. Each unticked one disables both controls. This runs on
     ''' every Next, before the form is shown.
     ''' </summary>
@@ -33,6 +33,8 @@ Public Class ProtecChegada
         If CbSC.Checked = True Then
 
             CalculosChegada.SC.Enabled = True
+
+            CalculosChegada.SCV.Enabled = True
             CalculosChegada.SCV.Text = "0000"
 
         Else
@@ -44,6 +46,8 @@ Public Class ProtecChegada
         If CbCC.Checked = True Then
 
             CalculosChegada.CC.Enabled = True
+
+            CalculosChegada.CCV.Enabled = True
             CalculosChegada.CCV.Text = "0000"
 
         Else
@@ -54,6 +58,8 @@ Public Class ProtecChegada
         If CbSCth.Checked = True Then
 
             CalculosChegada.SCth.Enabled = True
+
+            CalculosChegada.SCthV.Enabled = True
             CalculosChegada.SCthV.Text = "0000"
 
         Else
@@ -65,6 +71,8 @@ Public Class ProtecChegada
         If CbDF.Checked = True Then
 
             CalculosChegada.DF.Enabled = True
+
+            CalculosChegada.DFV.Enabled = True
             CalculosChegada.DFV.Text = "0000"
 
         Else
@@ -76,6 +84,8 @@ Public Class ProtecChegada
         If CbFTb.Checked = True Then
 
             CalculosChegada.FTb.Enabled = True
+
+            CalculosChegada.FTbV.Enabled = True
             CalculosChegada.FTbV.Text = "0000"
 
         Else
@@ -87,6 +97,8 @@ Public Class ProtecChegada
         If CbFTa.Checked = True Then
 
             CalculosChegada.FTa.Enabled = True
+
+            CalculosChegada.FTaV.Enabled = True
             CalculosChegada.FTaV.Text = "0000"
 
         Else
@@ -98,6 +110,8 @@ Public Class ProtecChegada
         If CbFD.Checked = True Then
 
             CalculosChegada.FD.Enabled = True
+
+            CalculosChegada.FDV.Enabled = True
             CalculosChegada.FDV.Text = "0000"
 
         Else
@@ -109,6 +123,8 @@ Public Class ProtecChegada
         If CbSFI.Checked = True Then
 
             CalculosChegada.SFI.Enabled = True
+
+            CalculosChegada.SFIV.Enabled = True
             CalculosChegada.SFIV.Text = "0000"
 
         Else
@@ -120,6 +136,8 @@ Public Class ProtecChegada
         If CbSubT.Checked = True Then
 
             CalculosChegada.SubT.Enabled = True
+
+            CalculosChegada.SubTV.Enabled = True
             CalculosChegada.SubTV.Text = "0000"
 
         Else
@@ -131,6 +149,8 @@ Public Class ProtecChegada
         If CbSobT.Checked = True Then
 
             CalculosChegada.SobT.Enabled = True
+
+            CalculosChegada.SobTV.Enabled = True
             CalculosChegada.SobTV.Text = "0000"
 
         Else
@@ -141,6 +161,8 @@ Public Class ProtecChegada
         If CbMinF.Checked = True Then
 
             CalculosChegada.MinF.Enabled = True
+
+            CalculosChegada.MinFV.Enabled = True
             CalculosChegada.MinFV.Text = "0000"
 
         Else
@@ -151,6 +173,8 @@ Public Class ProtecChegada
         If CbMaxF.Checked = True Then
 
             CalculosChegada.MaxF.Enabled = True
+
+            CalculosChegada.MaxFV.Enabled = True
             CalculosChegada.MaxFV.Text = "0000"
 
         Else

@@ -65,6 +65,34 @@ Public Class MotorTests
         Assert.False(Screens.CalculosMotor.CC1.Enabled)
     End Sub
 
+    ''' <summary>
+    ''' Z0 cancelled, then Zln not a number: each time "Valores inválidos" shows and ProtecMotor
+    ''' stays; once both are given, CC1, unticked on the first try, shows its value enabled.
+    ''' </summary>
+    <Fact>
+    Public Sub AnImpedanceNotGivenKeepsProtecMotorOpen()
+        Dim answers As New Queue(Of Action(Of Form))(New Action(Of Form)() {
+            Sub(dialog) dialog.CancelButton.PerformClick(), Sub(dialog) dialog.Close(),
+            Sub(dialog) Reply(dialog, "abc"), Sub(dialog) dialog.Close(),
+            Sub(dialog) Reply(dialog, "0,5"), Sub(dialog) Reply(dialog, "1,5")})
+        Answer = Sub(dialog) answers.Dequeue()(dialog)
+        ReachProtecMotor()
+        With Screens.ProtecMotor
+            .CbCC0.Checked = True
+            .ProtecMotorSeguinte.PerformClick()
+            Assert.True(.Visible)
+            .CbCC1.Checked = True
+            .ProtecMotorSeguinte.PerformClick()
+            Assert.True(.Visible)
+            .ProtecMotorSeguinte.PerformClick()
+        End With
+        Assert.Empty(answers)
+        With Screens.CalculosMotor
+            Assert.True(.Visible And .CC1V.Enabled)
+            Assert.Equal({"76,98", "57,74"}, {.CC1V.Text, .CC0V.Text})
+        End With
+    End Sub
+
     <Fact>
     Public Sub AnteriorGoesBackOneStepKeepingWhatWasTyped()
         ReachProtecMotor()
