@@ -33,7 +33,6 @@ Public Class ProtecChegada
         If CbSC.Checked = True Then
 
             CalculosChegada.SC.Enabled = True
-
             CalculosChegada.SCV.Enabled = True
             CalculosChegada.SCV.Text = "0000"
 
@@ -46,7 +45,6 @@ Public Class ProtecChegada
         If CbCC.Checked = True Then
 
             CalculosChegada.CC.Enabled = True
-
             CalculosChegada.CCV.Enabled = True
             CalculosChegada.CCV.Text = "0000"
 
@@ -58,7 +56,6 @@ Public Class ProtecChegada
         If CbSCth.Checked = True Then
 
             CalculosChegada.SCth.Enabled = True
-
             CalculosChegada.SCthV.Enabled = True
             CalculosChegada.SCthV.Text = "0000"
 
@@ -71,7 +68,6 @@ Public Class ProtecChegada
         If CbDF.Checked = True Then
 
             CalculosChegada.DF.Enabled = True
-
             CalculosChegada.DFV.Enabled = True
             CalculosChegada.DFV.Text = "0000"
 
@@ -84,7 +80,6 @@ Public Class ProtecChegada
         If CbFTb.Checked = True Then
 
             CalculosChegada.FTb.Enabled = True
-
             CalculosChegada.FTbV.Enabled = True
             CalculosChegada.FTbV.Text = "0000"
 
@@ -97,7 +92,6 @@ Public Class ProtecChegada
         If CbFTa.Checked = True Then
 
             CalculosChegada.FTa.Enabled = True
-
             CalculosChegada.FTaV.Enabled = True
             CalculosChegada.FTaV.Text = "0000"
 
@@ -110,7 +104,6 @@ Public Class ProtecChegada
         If CbFD.Checked = True Then
 
             CalculosChegada.FD.Enabled = True
-
             CalculosChegada.FDV.Enabled = True
             CalculosChegada.FDV.Text = "0000"
 
@@ -123,7 +116,6 @@ Public Class ProtecChegada
         If CbSFI.Checked = True Then
 
             CalculosChegada.SFI.Enabled = True
-
             CalculosChegada.SFIV.Enabled = True
             CalculosChegada.SFIV.Text = "0000"
 
@@ -136,7 +128,6 @@ Public Class ProtecChegada
         If CbSubT.Checked = True Then
 
             CalculosChegada.SubT.Enabled = True
-
             CalculosChegada.SubTV.Enabled = True
             CalculosChegada.SubTV.Text = "0000"
 
@@ -149,7 +140,6 @@ Public Class ProtecChegada
         If CbSobT.Checked = True Then
 
             CalculosChegada.SobT.Enabled = True
-
             CalculosChegada.SobTV.Enabled = True
             CalculosChegada.SobTV.Text = "0000"
 
@@ -161,7 +151,6 @@ Public Class ProtecChegada
         If CbMinF.Checked = True Then
 
             CalculosChegada.MinF.Enabled = True
-
             CalculosChegada.MinFV.Enabled = True
             CalculosChegada.MinFV.Text = "0000"
 
@@ -173,7 +162,6 @@ Public Class ProtecChegada
         If CbMaxF.Checked = True Then
 
             CalculosChegada.MaxF.Enabled = True
-
             CalculosChegada.MaxFV.Enabled = True
             CalculosChegada.MaxFV.Text = "0000"
 

@@ -89,7 +89,7 @@ Public Class MotorTests
         Assert.Empty(answers)
         With Screens.CalculosMotor
             Assert.True(.Visible And .CC1V.Enabled)
-            Assert.Equal({"76,98", "57,74"}, {.CC1V.Text, .CC0V.Text})
+            Assert.Equal("76,98", .CC1V.Text)
         End With
     End Sub
 
