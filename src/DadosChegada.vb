@@ -57,8 +57,8 @@ Public Class DadosChegada
 
     Private Sub Sair_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sair.Click
         resposta = MsgBox("Deseja sair da aplicação?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
-        ' 6 is the Yes result; End stops the process without raising the forms' closing events.
-        If resposta = 6 Then
+        ' End stops the process without raising the forms' closing events.
+        If resposta = MsgBoxResult.Yes Then
             End
         End If
     End Sub
