@@ -1,6 +1,6 @@
 Public Class CalculosChegada
     Dim resposta As Double
-    Private Sub CalculosChegadaAnterior_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculosChegadaAnterior.Click
+    Private Sub CalculosChegadaAnterior_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculosChegadaAnterior.Click
         ' Closes this screen and shows the default ProtecChegada form.
         Me.Close()
         ProtecChegada.Show()

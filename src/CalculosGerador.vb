@@ -1,6 +1,6 @@
 Public Class CalculosGerador
 
-    Private Sub CalculosGeradorAnterior_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculosGeradorAnterior.Click
+    Private Sub CalculosGeradorAnterior_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculosGeradorAnterior.Click
         ' Show still runs after Close and returns to the input screen through its default form
         ' instance.
         Me.Close()

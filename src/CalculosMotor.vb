@@ -1,7 +1,7 @@
 Public Class CalculosMotor
     Dim resposta As Double
 
-    Private Sub CalculosMotorAnterior_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalculosMotorAnterior.Click
+    Private Sub CalculosMotorAnterior_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalculosMotorAnterior.Click
         Me.Close()
         ProtecMotor.Show()
     End Sub
