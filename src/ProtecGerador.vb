@@ -198,8 +198,8 @@ Public Class ProtecGerador
 #Region "Funcionalidade do botão SairBotão: Faz com que a aplicação pergunte se realmente quer sair da aplicaçào"
     Private Sub Sair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sair.Click
         resposta = MsgBox("Deseja sair da aplicação?", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
-        ' End stops the whole application at once, so no FormClosing or FormClosed handlers of
-        ' any open form run.
+        ' End stops the whole application at once, so no
+        ' FormClosing or FormClosed handlers of any open form run.
         If resposta = MsgBoxResult.Yes Then
             End
         End If
